@@ -1,0 +1,16 @@
+Module myfun
+    Public strxxMyName As String = String.Empty
+    Public Sub Errors(strX As String)
+        MsgBox(strX, MsgBoxStyle.Information, strxxMyName)
+    End Sub
+
+    Public ArLang() As String
+    Public CurLang As String = String.Empty
+    Public Const LangRU As String = "ru"
+    Public Const LangFR As String = "fr"
+    Public Const LangEN As String = "en"
+    ''' <summary>
+    ''' Ukrainian uses ISO 639-1 code "uk", though resource names end in "ua".
+    ''' </summary>
+    Public Const LangUA As String = "uk"
+End Module
