@@ -13,4 +13,7 @@ Module myfun
     ''' Ukrainian uses ISO 639-1 code "uk", though resource names end in "ua".
     ''' </summary>
     Public Const LangUA As String = "uk"
+    Public Function LangSuffix(strLang As String) As String
+        Return If(strLang = LangUA, "ua", strLang)
+    End Function
 End Module
