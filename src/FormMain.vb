@@ -1,8 +1,8 @@
 Public Class FormMain
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        strxxMyName = My.Application.Info.Title
-        Me.Text = strxxMyName
+        strMyName = My.Application.Info.Title
+        Me.Text = strMyName
         Me.BackgroundImage = My.Resources.back
         ArLang = {LangRU, LangFR, LangEN, LangUA}
         CurLang = Globalization.CultureInfo.CurrentUICulture.TwoLetterISOLanguageName

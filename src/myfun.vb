@@ -1,7 +1,7 @@
 Module myfun
-    Public strxxMyName As String = String.Empty
+    Public strMyName As String = String.Empty
     Public Sub Errors(strX As String)
-        MsgBox(strX, MsgBoxStyle.Information, strxxMyName)
+        MsgBox(strX, MsgBoxStyle.Information, strMyName)
     End Sub
 
     Public ArLang() As String
