@@ -1,7 +1,7 @@
 Module myfun
     Public strMyName As String = String.Empty
-    Public Sub Errors(strX As String)
-        MsgBox(strX, MsgBoxStyle.Information, strMyName)
+    Public Sub Errors(strMessage As String)
+        MsgBox(strMessage, MsgBoxStyle.Information, strMyName)
     End Sub
 
     Public ArLang() As String
